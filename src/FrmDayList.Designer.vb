@@ -48,9 +48,9 @@ Partial Class FrmDayList
         Me.BindingNavigatorSeparator2 = New System.Windows.Forms.ToolStripSeparator
         Me.Table1BindingNavigatorSaveItem = New System.Windows.Forms.ToolStripButton
         Me.Table1BindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DayReportDataSet2 = New Nature_Diary_V2005.DayReportDataSet2
-        Me.Table1TableAdapter = New Nature_Diary_V2005.DayReportDataSet2TableAdapters.Table1TableAdapter
-        Me.TableAdapterManager = New Nature_Diary_V2005.DayReportDataSet2TableAdapters.TableAdapterManager
+        Me.DayReportDataSet2 = New Nature_Diary_V2005.Nature_Diary_DatabaseDataSet
+        Me.Table1TableAdapter = New Nature_Diary_V2005.Nature_Diary_DatabaseDataSetTableAdapters.Table1TableAdapter
+        Me.TableAdapterManager = New Nature_Diary_V2005.Nature_Diary_DatabaseDataSetTableAdapters.TableAdapterManager
         Me.PersonalFirstTextBox = New System.Windows.Forms.TextBox
         DateLabel = New System.Windows.Forms.Label
         LocationLabel = New System.Windows.Forms.Label
@@ -294,7 +294,7 @@ Partial Class FrmDayList
         '
         Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
         Me.TableAdapterManager.Table1TableAdapter = Me.Table1TableAdapter
-        Me.TableAdapterManager.UpdateOrder = Nature_Diary_V2005.DayReportDataSet2TableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        Me.TableAdapterManager.UpdateOrder = Nature_Diary_V2005.Nature_Diary_DatabaseDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         '
         'PersonalFirstLabel
         '
@@ -339,10 +339,10 @@ Partial Class FrmDayList
 
     End Sub
     Friend WithEvents DataRepeater1 As Microsoft.VisualBasic.PowerPacks.DataRepeater
-    Friend WithEvents DayReportDataSet2 As Nature_Diary_V2005.DayReportDataSet2
+    Friend WithEvents DayReportDataSet2 As Nature_Diary_V2005.Nature_Diary_DatabaseDataSet
     Friend WithEvents Table1BindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents Table1TableAdapter As Nature_Diary_V2005.DayReportDataSet2TableAdapters.Table1TableAdapter
-    Friend WithEvents TableAdapterManager As Nature_Diary_V2005.DayReportDataSet2TableAdapters.TableAdapterManager
+    Friend WithEvents Table1TableAdapter As Nature_Diary_V2005.Nature_Diary_DatabaseDataSetTableAdapters.Table1TableAdapter
+    Friend WithEvents TableAdapterManager As Nature_Diary_V2005.Nature_Diary_DatabaseDataSetTableAdapters.TableAdapterManager
     Friend WithEvents Table1BindingNavigator As System.Windows.Forms.BindingNavigator
     Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
     Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel

@@ -11,12 +11,14 @@ Public Class FrmDayList
         ' Validate pushes the focused box's unsaved text into the row first, or UpdateAll misses
         ' the last edit.
         Me.Validate()
+        Me.ValidateChildren() ' Mono's ContainerControl.Validate is not implemented and pushes nothing.
         Me.Table1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.DayReportDataSet2)
 
     End Sub
 
     Private Sub FrmDayList_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoNavigator.Mend(Me.Table1BindingNavigator)
         ' ClearBeforeFill is set, so this replaces any loaded rows.
         Me.Table1TableAdapter.Fill(Me.DayReportDataSet2.Table1)
 

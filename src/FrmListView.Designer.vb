@@ -24,10 +24,10 @@ Partial Class FrmListView
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmListView))
-        Me.ListViewDataSet = New Nature_Diary_V2005.ListViewDataSet
+        Me.ListViewDataSet = New Nature_Diary_V2005.Nature_Diary_DatabaseDataSet
         Me.Table1BindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.Table1TableAdapter = New Nature_Diary_V2005.ListViewDataSetTableAdapters.Table1TableAdapter
-        Me.TableAdapterManager = New Nature_Diary_V2005.ListViewDataSetTableAdapters.TableAdapterManager
+        Me.Table1TableAdapter = New Nature_Diary_V2005.Nature_Diary_DatabaseDataSetTableAdapters.Table1TableAdapter
+        Me.TableAdapterManager = New Nature_Diary_V2005.Nature_Diary_DatabaseDataSetTableAdapters.TableAdapterManager
         Me.Table1BindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.BindingNavigatorAddNewItem = New System.Windows.Forms.ToolStripButton
         Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel
@@ -75,7 +75,7 @@ Partial Class FrmListView
         '
         Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
         Me.TableAdapterManager.Table1TableAdapter = Me.Table1TableAdapter
-        Me.TableAdapterManager.UpdateOrder = Nature_Diary_V2005.ListViewDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        Me.TableAdapterManager.UpdateOrder = Nature_Diary_V2005.Nature_Diary_DatabaseDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         '
         'Table1BindingNavigator
         '
@@ -276,10 +276,10 @@ Partial Class FrmListView
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents ListViewDataSet As Nature_Diary_V2005.ListViewDataSet
+    Friend WithEvents ListViewDataSet As Nature_Diary_V2005.Nature_Diary_DatabaseDataSet
     Friend WithEvents Table1BindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents Table1TableAdapter As Nature_Diary_V2005.ListViewDataSetTableAdapters.Table1TableAdapter
-    Friend WithEvents TableAdapterManager As Nature_Diary_V2005.ListViewDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents Table1TableAdapter As Nature_Diary_V2005.Nature_Diary_DatabaseDataSetTableAdapters.Table1TableAdapter
+    Friend WithEvents TableAdapterManager As Nature_Diary_V2005.Nature_Diary_DatabaseDataSetTableAdapters.TableAdapterManager
     Friend WithEvents Table1BindingNavigator As System.Windows.Forms.BindingNavigator
     Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
     Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel

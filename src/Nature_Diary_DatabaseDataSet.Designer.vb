@@ -596,6 +596,8 @@ Public Class Nature_Diary_DatabaseDataSet
             MyBase.Columns.Add(Me.columnText1)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnRec_No}, true))
             Me.columnRec_No.AutoIncrement = true
+            Me.columnRec_No.AutoIncrementSeed = -1
+            Me.columnRec_No.AutoIncrementStep = -1
             Me.columnRec_No.AllowDBNull = false
             Me.columnRec_No.ReadOnly = true
             Me.columnRec_No.Unique = true
@@ -1200,3 +1202,152 @@ Public Class Nature_Diary_DatabaseDataSet
         End Property
     End Class
 End Class
+
+Namespace Nature_Diary_DatabaseDataSetTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class Table1TableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _adapter As Global.Mono.Data.Sqlite.SqliteDataAdapter
+        
+        Private _clearBeforeFill As Boolean
+        
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        Private ReadOnly Property Adapter() As Global.Mono.Data.Sqlite.SqliteDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        Private Sub InitAdapter()
+            Dim connection As Global.Mono.Data.Sqlite.SqliteConnection = New Global.Mono.Data.Sqlite.SqliteConnection(Global.Nature_Diary_V2005.My.Settings.Nature_Diary_DatabaseConnectionString)
+            'Creates the database from its schema where it does not hold Table1 yet.
+            Dim schema As Global.System.IO.StreamReader = New Global.System.IO.StreamReader(GetType(Table1TableAdapter).Assembly.GetManifestResourceStream("Nature_Diary_V2005.Nature_Diary_Database.sql"))
+            connection.Open
+            Try
+                Call New Global.Mono.Data.Sqlite.SqliteCommand(schema.ReadToEnd, connection).ExecuteNonQuery
+            Finally
+                connection.Close
+                schema.Close
+            End Try
+            Me._adapter = New Global.Mono.Data.Sqlite.SqliteDataAdapter("SELECT * FROM Table1", connection)
+            Me._adapter.InsertCommand = Me.NewCommand("INSERT INTO Table1 (""Date"", Title, Image1, Image2, Image3, Weather, Location, UserDefine1, UserDefine2, Notes, Bird, PicBox1, PicBox2, PersonalFirst, Text1) VA"& _ 
+                "LUES (@Date, @Title, @Image1, @Image2, @Image3, @Weather, @Location, @UserDefine1, @UserDefine2, @Notes, @Bird, @PicBox1, @PicBox2, @PersonalFirst, @Text1); SELECT * FROM Table1 WHERE ""Rec No"" = last_insert_rowid()", connection)
+            Me._adapter.InsertCommand.UpdatedRowSource = Global.System.Data.UpdateRowSource.FirstReturnedRecord
+            Me._adapter.UpdateCommand = Me.NewCommand("UPDATE Table1 SET ""Date"" = @Date, Title = @Title, Image1 = @Image1, Image2 = @Image2, Image3 = @Image3, Weather = @Weather, Location = @Location, UserDefine1 = @UserDefine1, UserDe"& _ 
+                "fine2 = @UserDefine2, Notes = @Notes, Bird = @Bird, PicBox1 = @PicBox1, PicBox2 = @PicBox2, PersonalFirst = @PersonalFirst, Text1 = @Text1 WHERE ""Rec No"" = @Original_Rec_No", connection)
+            Me._adapter.DeleteCommand = Me.NewCommand("DELETE FROM Table1 WHERE ""Rec No"" = @Original_Rec_No", connection)
+        End Sub
+        
+        'A command whose parameters take each column of Table1 by its own name, and the original Rec No.
+        Private Function NewCommand(ByVal commandText As String, ByVal connection As Global.Mono.Data.Sqlite.SqliteConnection) As Global.Mono.Data.Sqlite.SqliteCommand
+            Dim command As Global.Mono.Data.Sqlite.SqliteCommand = New Global.Mono.Data.Sqlite.SqliteCommand(commandText, connection)
+            For Each column As Global.System.Data.DataColumn In New Global.Nature_Diary_V2005.Nature_Diary_DatabaseDataSet.Table1DataTable().Columns
+                Dim parameter As Global.Mono.Data.Sqlite.SqliteParameter = New Global.Mono.Data.Sqlite.SqliteParameter("@"&column.ColumnName)
+                parameter.SourceColumn = column.ColumnName
+                If (column.ColumnName = "Rec No") Then
+                    parameter.ParameterName = "@Original_Rec_No"
+                    parameter.SourceVersion = Global.System.Data.DataRowVersion.Original
+                End If
+                command.Parameters.Add(parameter)
+            Next
+            Return command
+        End Function
+        
+        Public Overridable Function Fill(ByVal dataTable As Global.Nature_Diary_V2005.Nature_Diary_DatabaseDataSet.Table1DataTable) As Integer
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return Me.Adapter.Fill(dataTable)
+        End Function
+        
+        Public Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(dataRows)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''TableAdapterManager is used to coordinate TableAdapters in the dataset to enable Hierarchical Update scenarios
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class TableAdapterManager
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _updateOrder As UpdateOrderOption
+        
+        Private _table1TableAdapter As Table1TableAdapter
+        
+        Private _backupDataSetBeforeUpdate As Boolean
+        
+        Public Property UpdateOrder() As UpdateOrderOption
+            Get
+                Return Me._updateOrder
+            End Get
+            Set
+                Me._updateOrder = value
+            End Set
+        End Property
+        
+        Public Property Table1TableAdapter() As Table1TableAdapter
+            Get
+                Return Me._table1TableAdapter
+            End Get
+            Set
+                Me._table1TableAdapter = value
+            End Set
+        End Property
+        
+        Public Property BackupDataSetBeforeUpdate() As Boolean
+            Get
+                Return Me._backupDataSetBeforeUpdate
+            End Get
+            Set
+                Me._backupDataSetBeforeUpdate = value
+            End Set
+        End Property
+        
+        '''<summary>
+        '''Update all changes to the dataset: inserted rows, then changed rows, then deleted rows.
+        '''</summary>
+        Public Overridable Function UpdateAll(ByVal dataSet As Global.Nature_Diary_V2005.Nature_Diary_DatabaseDataSet) As Integer
+            Dim result As Integer = 0
+            For Each state As Global.System.Data.DataViewRowState In New Global.System.Data.DataViewRowState() {Global.System.Data.DataViewRowState.Added, Global.System.Data.DataViewRowState.ModifiedCurrent, Global.System.Data.DataViewRowState.Deleted}
+                Dim rows() As Global.System.Data.DataRow = dataSet.Table1.Select(Nothing, Nothing, state)
+                If (rows.Length > 0) Then
+                    result = (result + Me._table1TableAdapter.Update(rows))
+                End If
+            Next
+            Return result
+        End Function
+        
+        '''<summary>
+        '''Update Order Option
+        '''</summary>
+        Public Enum UpdateOrderOption
+            
+            InsertUpdateDelete = 0
+        End Enum
+    End Class
+End Namespace
