@@ -19,6 +19,8 @@ Public Class FrmDayList
 
     Private Sub FrmDayList_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MonoNavigator.Mend(Me.Table1BindingNavigator)
+        ' Mono's Binding parses an empty Date box through DateTimeConverter to 0001-01-01, where .NET stores no date.
+        AddHandler Me.DateTextBox.DataBindings("Text").Parse, Sub(box As Object, parse As ConvertEventArgs) If String.Empty.Equals(parse.Value) Then parse.Value = DBNull.Value
         ' ClearBeforeFill is set, so this replaces any loaded rows.
         Me.Table1TableAdapter.Fill(Me.DayReportDataSet2.Table1)
 

@@ -1,15 +1,16 @@
 Imports System.Drawing
 Imports System.IO
 
-' A database of the tests' own, made by the program from its schema, with two entries: the first
-' with both pictures, the second with none.
+' A database of the tests' own, made by the program from its schema, with two entries (unless asked
+' for none): the first with both pictures, the second with none.
 Friend Module TestDatabase
 
     Friend ReadOnly Picture As Byte() = MakePicture()
 
-    Friend Function Create() As String
+    Friend Function Create(Optional ByVal withEntries As Boolean = True) As String
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".db")
         My.Settings("Nature_Diary_DatabaseConnectionString") = "Data Source=" & path
+        If Not withEntries Then Return path
         Dim data As New Nature_Diary_DatabaseDataSet
         data.Table1.AddTable1Row(#5/1/2026#, Nothing, Nothing, Nothing, Nothing, "Sunny", "Marsh", Nothing, Nothing, "Heron at dawn", "Grey Heron", Picture, Picture, "Yes", "Pelecaniformes")
         data.Table1.AddTable1Row(#5/2/2026#, Nothing, Nothing, Nothing, Nothing, "Rain", "Wood", Nothing, Nothing, "Robin singing", "Robin", Nothing, Nothing, "No", "Passeriformes")

@@ -39,10 +39,15 @@ Public Class ViewTests
             Type(view.PersonalFirstTextBox, "Yes")
             Type(view.NotesTextBox, "Grebe")
             view.Table1BindingNavigatorSaveItem.PerformClick()
+            view.BindingNavigatorAddNewItem.PerformClick()
+            Type(view.LocationTextBox, "Orchard")
+            view.Table1BindingNavigatorSaveItem.PerformClick()
         End Using
         Dim table As Nature_Diary_DatabaseDataSet.Table1DataTable = TestDatabase.Read()
-        Assert.Equal(3, table.Count)
+        Assert.Equal(4, table.Count)
         Assert.Equal(New Object() {#6/1/2026#, "Lake", "Grebe", "Yes"}, New Object() {table(2)._Date, table(2).Location, table(2).Notes, table(2).PersonalFirst})
+        Assert.Equal("Orchard", table(3).Location)
+        Assert.True(table(3).Is_DateNull())
         Assert.Equal(TestDatabase.Picture, table(0).PicBox2)
         Assert.True(table(1).IsPicBox1Null())
     End Sub
@@ -75,23 +80,41 @@ Public Class ViewTests
         Using view As New FrmListView
             view.Show()
             Dim grid As DataGridView = view.Table1DataGridView
-            Assert.Equal(3, grid.Rows.Count)
+            Assert.Equal(2, grid.Rows.Count)
             Assert.Equal("of 2", view.BindingNavigatorCountItem.Text)
             TypeCell(grid, 5, 0, "Heron edited")
-            TypeCell(grid, 1, grid.NewRowIndex, "Wren")
-            TypeCell(grid, 2, grid.CurrentCell.RowIndex, "Passeriformes")
-            TypeCell(grid, 1, grid.NewRowIndex, "Teal")
-            view.BindingNavigatorAddNewItem.PerformClick()
-            TypeCell(grid, 1, grid.CurrentCell.RowIndex, "Coot")
             grid.CurrentCell = grid(1, 1)
+            view.BindingNavigatorAddNewItem.PerformClick()
+            view.BindingNavigatorAddNewItem.PerformClick()
+            Assert.Equal("of 4", view.BindingNavigatorCountItem.Text)
+            TypeCell(grid, 1, 2, "Wren")
+            Press(grid, Keys.Tab)
+            TypeCell(grid, 2, 2, "Passeriformes")
+            Press(grid, Keys.Enter)
+            TypeCell(grid, 1, 3, "Coot")
+            TypeCell(grid, 1, 1, "Robin edited")
             view.BindingNavigatorDeleteItem.PerformClick()
             TypeCell(grid, 7, 0, "No")
             view.Table1BindingNavigatorSaveItem.PerformClick()
-            Assert.Equal(5, grid.Rows.Count)
+            Assert.Equal(3, grid.Rows.Count)
         End Using
         Dim table As Nature_Diary_DatabaseDataSet.Table1DataTable = TestDatabase.Read()
-        Assert.Equal(New String() {"Grey Heron", "Wren", "Teal", "Coot"}, (From row As Nature_Diary_DatabaseDataSet.Table1Row In table Select row.Bird).ToArray())
+        Assert.Equal(New String() {"Grey Heron", "Wren", "Coot"}, (From row As Nature_Diary_DatabaseDataSet.Table1Row In table Select row.Bird).ToArray())
         Assert.Equal(New String() {"Heron edited", "No", "Passeriformes"}, New String() {table(0).Notes, table(0).PersonalFirst, table(1).Text1})
+    End Sub
+
+    <Fact>
+    Public Sub ListViewAddsTheFirstEntryOfAnEmptyDiary()
+        TestDatabase.Create(withEntries:=False)
+        Using view As New FrmListView
+            view.Show()
+            view.BindingNavigatorAddNewItem.PerformClick()
+            TypeCell(view.Table1DataGridView, 1, 0, "Sparrowhawk")
+            Press(view.Table1DataGridView, Keys.Enter)
+            view.Table1BindingNavigatorSaveItem.PerformClick()
+            Assert.Equal(1, view.Table1DataGridView.Rows.Count)
+        End Using
+        Assert.Equal(New String() {"Sparrowhawk"}, (From row As Nature_Diary_DatabaseDataSet.Table1Row In TestDatabase.Read() Select row.Bird).ToArray())
     End Sub
 
     <Fact>
@@ -110,6 +133,12 @@ Public Class ViewTests
     Private Shared Sub Type(ByVal box As TextBox, ByVal text As String)
         box.Focus()
         box.Text = text
+        Application.DoEvents()
+    End Sub
+
+    ' Presses a key in the grid, as a user does.
+    Private Shared Sub Press(ByVal grid As DataGridView, ByVal key As Keys)
+        GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, New Object() {key})
         Application.DoEvents()
     End Sub
 
