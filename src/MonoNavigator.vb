@@ -1,9 +1,11 @@
 ' Mono's BindingSource.AddNew stays on the current entry, and Mono's BindingNavigator takes no typed
-' position: both views' navigators get these two mends here.
+' position and acts without validating the focused box: both views' navigators get these mends here.
 Friend Module MonoNavigator
 
     Friend Sub Mend(ByVal navigator As BindingNavigator)
         Dim source As BindingSource = navigator.BindingSource
+        ' A mouse click raises ItemClicked before the item's own Click moves, adds or deletes.
+        AddHandler navigator.ItemClicked, Sub(sender As Object, e As ToolStripItemClickedEventArgs) navigator.FindForm().ValidateChildren()
         AddHandler source.ListChanged, Sub(sender As Object, e As System.ComponentModel.ListChangedEventArgs)
                                            If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(source(e.NewIndex), DataRowView).IsNew Then source.Position = e.NewIndex
                                        End Sub

@@ -29,9 +29,11 @@ Public Class ViewTests
         Using view As New FrmDayList
             view.Show()
             Assert.Equal(4, view.PicBox1PictureBox.Image.Width)
-            view.BindingNavigatorMoveNextItem.PerformClick()
+            Type(view.LocationTextBox, "Marsh north")
+            Click(view.BindingNavigatorMoveNextItem)
             Assert.Equal("Wood", view.LocationTextBox.Text)
-            view.BindingNavigatorAddNewItem.PerformClick()
+            Type(view.LocationTextBox, "Wood south")
+            Click(view.BindingNavigatorAddNewItem)
             Assert.Equal("3", view.BindingNavigatorPositionItem.Text)
             Assert.Equal("", view.LocationTextBox.Text)
             Type(view.DateTextBox, "2026-06-01")
@@ -45,6 +47,7 @@ Public Class ViewTests
         End Using
         Dim table As Nature_Diary_DatabaseDataSet.Table1DataTable = TestDatabase.Read()
         Assert.Equal(4, table.Count)
+        Assert.Equal(New String() {"Marsh north", "Wood south"}, New String() {table(0).Location, table(1).Location})
         Assert.Equal(New Object() {#6/1/2026#, "Lake", "Grebe", "Yes"}, New Object() {table(2)._Date, table(2).Location, table(2).Notes, table(2).PersonalFirst})
         Assert.Equal("Orchard", table(3).Location)
         Assert.True(table(3).Is_DateNull())
@@ -133,6 +136,15 @@ Public Class ViewTests
     Private Shared Sub Type(ByVal box As TextBox, ByVal text As String)
         box.Focus()
         box.Text = text
+        Application.DoEvents()
+    End Sub
+
+    ' Clicks a navigator button with the mouse, as a user does.
+    Private Shared Sub Click(ByVal item As ToolStripItem)
+        Dim mouse As New MouseEventArgs(MouseButtons.Left, 1, item.Bounds.X + 2, item.Bounds.Y + 2, 0)
+        For Each handler As String In New String() {"OnMouseMove", "OnMouseDown", "OnMouseUp"}
+            GetType(ToolStrip).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item.Owner, New Object() {mouse})
+        Next
         Application.DoEvents()
     End Sub
 
