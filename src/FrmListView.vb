@@ -22,6 +22,12 @@ Public Class FrmListView
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso Me.Table1DataGridView.Rows.Count > Me.Table1BindingSource.Count Then Me.Table1DataGridView.Rows.RemoveAt(Me.Table1BindingSource.Count)
     End Sub
 
+    ' Mono's grid parses an emptied Date cell through DateTimeConverter to 0001-01-01, where .NET stores no date.
+    Private Sub Table1DataGridView_CellValueChanged(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles Table1DataGridView.CellValueChanged
+        Dim cell As DataGridViewCell = Me.Table1DataGridView(e.ColumnIndex, e.RowIndex)
+        If String.Empty.Equals(cell.EditedFormattedValue) AndAlso Date.MinValue.Equals(cell.Value) Then cell.Value = DBNull.Value
+    End Sub
+
     ' Runs before the navigator deletes: Mono's grid, left in edit in the deleted entry, keeps a current cell that no longer exists.
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
         Me.Table1DataGridView.EndEdit()

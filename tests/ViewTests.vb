@@ -86,6 +86,7 @@ Public Class ViewTests
             Assert.Equal(2, grid.Rows.Count)
             Assert.Equal("of 2", view.BindingNavigatorCountItem.Text)
             TypeCell(grid, 5, 0, "Heron edited")
+            TypeCell(grid, 3, 0, "")
             grid.CurrentCell = grid(1, 1)
             view.BindingNavigatorAddNewItem.PerformClick()
             view.BindingNavigatorAddNewItem.PerformClick()
@@ -104,6 +105,7 @@ Public Class ViewTests
         Dim table As Nature_Diary_DatabaseDataSet.Table1DataTable = TestDatabase.Read()
         Assert.Equal(New String() {"Grey Heron", "Wren", "Coot"}, (From row As Nature_Diary_DatabaseDataSet.Table1Row In table Select row.Bird).ToArray())
         Assert.Equal(New String() {"Heron edited", "No", "Passeriformes"}, New String() {table(0).Notes, table(0).PersonalFirst, table(1).Text1})
+        Assert.True(table(0).Is_DateNull())
     End Sub
 
     <Fact>
